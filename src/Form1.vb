@@ -114,7 +114,7 @@ Public Class Form1
     End Function
     Private Function IsMcFG(ByVal ScanData As String) As String
 
-        If ScanData.Length < 9 Then
+        If ScanData.Length < 10 Then
             Return "unknow"
         End If
 
