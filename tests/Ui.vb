@@ -25,6 +25,8 @@ Public Module Ui
         For Each Open As Form In Application.OpenForms.Cast(Of Form).ToList()
             Open.Dispose()
         Next
+        ' Under Mono a Form1 closed in its Load stays undisposed, and the run it ended leaves a quit
+        ' message that would end the next dialog at once.
         App.My.MyProject.Forms.Form1 = Nothing
         Application.DoEvents()
         Messages.Clear()
