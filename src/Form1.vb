@@ -346,7 +346,7 @@ Public Class Form1
             ' changes which row is marked.
             Dim DR As DataRow = DT_MC_COLLATION_CHECK.Rows(DataGrid1.CurrentCell.RowNumber)
             ' Rejects this app's own MAT2D material label when a maker label is expected.
-            If QRCode.Substring(0, 5) = "MAT2D" Then
+            If QRCode.StartsWith("MAT2D") Then
                 ShowError("Label นี้ไม่ใช่ของ Maker")
                 Exit Sub
             End If
