@@ -362,8 +362,10 @@ Public Class Form1
                 ' Dashes and spaces are stripped from the scan, and the heat number is tried as
                 ' stored and then without dashes. For example, heat "AB-123" and scan "XX AB-123
                 ' YY" give "XXAB123YY". "AB-123" is not found there, but "AB123" is, so the row is
-                ' OK.
-                If ScanDataCompare.IndexOf(COLLATION) >= 0 Then
+                ' OK. A row with no heat number is NOT.
+                If COLLATION_NO_DASH = "" Then
+                    DR("STATUS") = "NOT"
+                ElseIf ScanDataCompare.IndexOf(COLLATION) >= 0 Then
                     DR("STATUS") = "OK"
                 ElseIf ScanDataCompare.IndexOf(COLLATION_NO_DASH) >= 0 Then
                     DR("STATUS") = "OK"
