@@ -295,9 +295,12 @@ Public Class Form1
             Dim LabelType As String = CheckLabelType(ScanData)
             If LabelType = "FG2D" Then
                 Dim strArray() As String = ScanData.Split(";")
-                ' PACK2D labels with fewer than 16 fields carry the material number in the third
-                ' field, and longer ones in the second.
-                If strArray.Length < 16 Then
+                ' PACK2D labels with 3 to 15 fields carry the material number in the third field,
+                ' and longer ones in the second.
+                If strArray.Length < 3 Then
+                    MsgBox("Unknow Label")
+                    Exit Sub
+                ElseIf strArray.Length < 16 Then
                     MC_NO = strArray(2)
 
                 Else
@@ -306,6 +309,10 @@ Public Class Form1
                 End If
             ElseIf LabelType = "MC2D" Then
                 Dim strArray() As String = ScanData.Split(";")
+                If strArray.Length < 2 Then
+                    MsgBox("Unknow Label")
+                    Exit Sub
+                End If
                 MC_NO = strArray(1)
             ElseIf LabelType = "FG" Or LabelType = "MC" Then
                 ' The material number is everything after position 9 for MC labels and after
