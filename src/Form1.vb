@@ -61,8 +61,8 @@ Public Class Form1
         DT_MC_COLLATION_CHECK.Columns.Add("COLLATION", Type.GetType("System.String"))
         DT_MC_COLLATION_CHECK.Columns.Add("STATUS", Type.GetType("System.String"))
 
-        ' A duplicate MAT_NO from the service makes Rows.Add throw, so GetMCList ends in its catch
-        ' and returns False.
+        ' A duplicate MAT_NO from the service makes Rows.Add throw, so GetMCList ends in its catch,
+        ' drops the rows it added and returns False.
         Dim Keys(0) As DataColumn
         Keys(0) = DT_MC_COLLATION_CHECK.Columns("MAT_NO")
         DT_MC_COLLATION_CHECK.PrimaryKey = Keys
@@ -95,6 +95,7 @@ Public Class Form1
 
         Catch ex As Exception
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+            DT_MC_COLLATION_CHECK.Clear()
             MsgBox(ex.Message)
             Return False
         End Try
