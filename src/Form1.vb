@@ -361,8 +361,8 @@ Public Class Form1
 
             If Not DR Is Nothing Then
                 DR("COLLATION") = ScanData
-                Dim COLLATION As String = DR("HEAT_NO").ToString()
-                Dim COLLATION_NO_DASH = COLLATION.Replace("-", "")
+                Dim HEAT_NO As String = DR("HEAT_NO").ToString()
+                Dim HEAT_NO_NO_DASH = HEAT_NO.Replace("-", "")
 
                 Dim ScanDataCompare As String = ScanData.ToString()
                 ScanDataCompare = ScanData.ToString().Replace("-", "")
@@ -371,11 +371,11 @@ Public Class Form1
                 ' stored and then without dashes. For example, heat "AB-123" and scan "XX AB-123
                 ' YY" give "XXAB123YY". "AB-123" is not found there, but "AB123" is, so the row is
                 ' OK. A row with no heat number is NOT.
-                If COLLATION_NO_DASH = "" Then
+                If HEAT_NO_NO_DASH = "" Then
                     DR("STATUS") = "NOT"
-                ElseIf ScanDataCompare.IndexOf(COLLATION) >= 0 Then
+                ElseIf ScanDataCompare.IndexOf(HEAT_NO) >= 0 Then
                     DR("STATUS") = "OK"
-                ElseIf ScanDataCompare.IndexOf(COLLATION_NO_DASH) >= 0 Then
+                ElseIf ScanDataCompare.IndexOf(HEAT_NO_NO_DASH) >= 0 Then
                     DR("STATUS") = "OK"
                 Else
                     DR("STATUS") = "NOT"
