@@ -147,10 +147,10 @@ Public Class Form1
     End Function
     Private Function CheckLabelType(ByVal ScanData As String) As String
 
-        Dim TT As String = Is2D(ScanData)
+        Dim Type2D As String = Is2D(ScanData)
 
-        If TT <> "unknow" Then
-            Return TT
+        If Type2D <> "unknow" Then
+            Return Type2D
         Else
             Return IsMcFG(ScanData)
         End If
