@@ -38,9 +38,8 @@ Public Class Form1
     End Function
     Private Sub GetUserList()
         Try
-            Dim DT_User As New DataTable
+            Dim DT_User As DataTable = WCFclient.GetUser()
             Dim dr As DataRow
-            DT_User = WCFclient.GetUser()
 
             For Each dr In DT_User.Rows
                 UserList.Add(dr("ID").ToString)
@@ -281,8 +280,7 @@ Public Class Form1
     Private Sub DoCheck(ByVal ScanData As String)
 
         If State = "INPUT_IN_NO" Then
-            Dim IN_No As String = ScanData
-            TbxIN_NO.Text = IN_No
+            TbxIN_NO.Text = ScanData
             If Not GetMCList(TbxIN_NO.Text.Trim) Then
                 MsgBox("Not Found this IN-No.")
                 Exit Sub
@@ -319,7 +317,6 @@ Public Class Form1
                 ' The material number is everything after position 9 for MC labels and after
                 ' position 8 for FG labels.
                 Dim NoStartAt As Integer = IIf(LabelType = "MC", 9, 8)
-                Dim LenCopy As Integer = IIf(LabelType = "MC", 5, 4)
                 MC_NO = ScanData.Substring(NoStartAt, ScanData.Length - NoStartAt)
             Else
                 MsgBox("Unknow Label")
@@ -349,12 +346,11 @@ Public Class Form1
             End If
 
         ElseIf State = "INPUT_COLLATION" Then
-            Dim QRCode As String = ScanData
             ' The row comes from the grid's current cell, so moving the cell between the two scans
             ' changes which row is marked.
             Dim DR As DataRow = DT_MC_COLLATION_CHECK.Rows(DataGrid1.CurrentCell.RowNumber)
             ' Rejects this app's own MAT2D material label when a maker label is expected.
-            If QRCode.StartsWith("MAT2D") Then
+            If ScanData.StartsWith("MAT2D") Then
                 ShowError("Label นี้ไม่ใช่ของ Maker")
                 Exit Sub
             End If
@@ -364,8 +360,7 @@ Public Class Form1
                 Dim HEAT_NO As String = DR("HEAT_NO").ToString()
                 Dim HEAT_NO_NO_DASH = HEAT_NO.Replace("-", "")
 
-                Dim ScanDataCompare As String = ScanData.ToString()
-                ScanDataCompare = ScanData.ToString().Replace("-", "")
+                Dim ScanDataCompare As String = ScanData.Replace("-", "")
                 ScanDataCompare = ScanDataCompare.Replace(" ", "")
                 ' Dashes and spaces are stripped from the scan, and the heat number is tried as
                 ' stored and then without dashes. For example, heat "AB-123" and scan "XX AB-123
@@ -411,9 +406,7 @@ Public Class Form1
     Private Sub Barcode1_OnRead(ByVal sender As Object, ByVal readerData As Symbol.Barcode.ReaderData) Handles Barcode1.OnRead
         ' Only successful reads reach DoCheck.
         If (readerData.Result = Symbol.Results.SUCCESS) Then
-            Dim ScanData As String = readerData.Text
-
-            DoCheck(ScanData)
+            DoCheck(readerData.Text)
         End If
     End Sub
 End Class
